@@ -10,12 +10,12 @@ Module basCommon
 
     'exe のあるフォルダ（末尾の区切りなし）。呼出し側で "\ファイル名" を付ける
     Public Function Get_AppPath2() As String
-        Return System.Windows.Forms.Application.StartupPath.TrimEnd("\"c, "/"c)
+        Return System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
     End Function
 
     'exe 名（拡張子なし）：INIファイル名に使う
     Public Function Get_AppExeName2() As String
-        Return System.IO.Path.GetFileNameWithoutExtension(System.Windows.Forms.Application.ExecutablePath)
+        Return System.IO.Path.GetFileNameWithoutExtension(System.Reflection.Assembly.GetExecutingAssembly().Location)
     End Function
 
     '保存ファイル名の指定：選ばれたパス、キャンセル時は ""

@@ -21,9 +21,11 @@ Module basORCA
     Public strORCANyukinCode() As String = New String(0) {}
     Public strORCANyukinName() As String = New String(0) {}
 
-    'INI ファイルのパス（exe と同じ場所）
+    'INI ファイルのパス（Get_Sys と同じ）
     Private Function Get_IniPath() As String
-        Return Get_AppPath2() & "\" & Get_AppExeName2() & ".ini"
+        Dim strPath As String = System.Windows.Forms.Application.StartupPath
+        If strPath.EndsWith("\") = False Then strPath = strPath & "\"
+        Return strPath & Get_AppExeName2() & ".ini"
     End Function
 
     'ORCA接続設定取得
