@@ -23,12 +23,24 @@ Module basKaniPass
     End Function
 
     ''' <summary>
+    ''' URL を既定のブラウザで開く。開けないときは例外になる
+    ''' </summary>
+    Public Function Open_Browser(ByVal strWURL As String) As Integer
+        Try
+            System.Diagnostics.Process.Start(strWURL)
+        Catch ex As System.ComponentModel.Win32Exception
+            'Mono（Linux）では URL を直接開けないため xdg-open に渡す
+            System.Diagnostics.Process.Start("xdg-open", """" & strWURL & """")
+        End Try
+        Return 0
+    End Function
+
+    ''' <summary>
     ''' バージョンアップ確認：strUpdateURL を既定のブラウザで開く。正常:0 エラー:-1
     ''' </summary>
     Public Function Auto_Update() As Integer
         Try
-            System.Diagnostics.Process.Start(strUpdateURL)
-            Return 0
+            Return Open_Browser(strUpdateURL)
         Catch ex As Exception
             MessageBox.Show("バージョンアップ確認のページを開けません。" & vbCrLf & strUpdateURL & vbCrLf & ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return -1

@@ -85,7 +85,7 @@ Public Class frmKaniPass
     ''' </summary>
     Private Sub lnkMember_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMember.LinkClicked
         Try
-            System.Diagnostics.Process.Start(strMemberHP)
+            Open_Browser(strMemberHP)
         Catch ex As Exception
             MessageBox.Show("会員ページを開けません。" & vbCrLf & strMemberHP & vbCrLf & ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -126,3 +126,30 @@ Public Class DialogWatcher
         tmrWatch.Dispose()
     End Sub
 End Class
+
+''' <summary>
+''' 保存ダイアログ（Mono の共通ダイアログ）にファイル名を入れて保存、または キャンセル
+''' </summary>
+Public Module FileDialogHelper
+    Public Function SaveAs(ByVal strPath As String) As Func(Of Form, Boolean)
+        Return Function(frm)
+                   If frm.GetType.Name <> "DialogForm" Then Return False
+                   Dim lst = AllControls(frm)
+                   If strPath Is Nothing Then
+                       lst.OfType(Of Button).First(Function(b) b.Text = "Cancel").PerformClick()
+                   Else
+                       lst.OfType(Of ComboBox).First(Function(c) c.Text.EndsWith(".csv")).Text = strPath
+                       lst.OfType(Of Button).First(Function(b) b.Text = "Save").PerformClick()
+                   End If
+                   Return True
+               End Function
+    End Function
+
+    Public Function AllControls(ByVal c As Control) As List(Of Control)
+        Dim lst As New List(Of Control) From {c}
+        For Each cc As Control In c.Controls
+            lst.AddRange(AllControls(cc))
+        Next
+        Return lst
+    End Function
+End Module
