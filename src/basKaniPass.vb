@@ -23,13 +23,14 @@ Module basKaniPass
     End Function
 
     ''' <summary>
-    ''' URL を既定のブラウザで開く。開けないときは例外になる
+    ''' URL（またはファイル）を既定のアプリケーションで開く。開けないときは例外になる
     ''' </summary>
     Public Function Open_Browser(ByVal strWURL As String) As Integer
         Try
             System.Diagnostics.Process.Start(strWURL)
         Catch ex As System.ComponentModel.Win32Exception
-            'Mono（Linux）では URL を直接開けないため xdg-open に渡す
+            'Mono（Linux）では URL・ファイルを直接開けないため xdg-open に渡す（ファイルは区切りを直す）
+            If System.IO.File.Exists(strWURL) Then strWURL = strWURL.Replace("\"c, System.IO.Path.DirectorySeparatorChar)
             System.Diagnostics.Process.Start("xdg-open", """" & strWURL & """")
         End Try
         Return 0

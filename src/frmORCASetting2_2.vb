@@ -14,14 +14,6 @@ Public Class frmORCASetting2_2
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         Dim intRtn As Integer
 
-        If txtIPAddress.Text.Trim.Length = 0 Then
-            MessageBox.Show("ORCAのアドレスを入力して下さい。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Exit Sub
-        End If
-        If Is_Numeric(txtPort.Text) = False Then
-            MessageBox.Show("ポートの指定が誤りです。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Exit Sub
-        End If
         strORCAIPAddress = txtIPAddress.Text.Trim
         strORCAPort = txtPort.Text.Trim
         strORCADBName = txtDBName.Text.Trim
