@@ -268,7 +268,7 @@ Public Class frmMain
         frmA2 = Nothing
     End Sub
     Private Sub mnuHelpManual_Click(sender As System.Object, e As System.EventArgs) Handles mnuHelpManual.Click
-        System.Diagnostics.Process.Start(Get_AppPath2() + "\manual.pdf")
+        Open_Browser(Get_AppPath2() + "\manual.pdf")
     End Sub
     Private Sub mnuHelpVerUp_Click(sender As System.Object, e As System.EventArgs) Handles mnuHelpVerup.Click
         Dim i As Integer = 0
