@@ -61,7 +61,7 @@ Public Class MainTests
 
     <Fact>
     Public Sub Search_AnonymousDisplay_MasksNumberAndNames()
-        IO.File.AppendAllText(IniPath(), "[Option]" & vbCrLf & "Tokumei=1" & vbCrLf)
+        AppendIni("[Option]" & vbCrLf & "Tokumei=1" & vbCrLf)
         Dim f = StartMain()
         Search(f)
         Assert.Equal("XXXXX", f.dgvData.Rows(1).Cells(0).Value)

@@ -21,6 +21,11 @@ Public Module TestHelper
                              "DBName=orca" & vbCrLf & "User=orca" & vbCrLf & "Password=orca" & vbCrLf)
     End Sub
 
+    'INI に追記（Shift-JIS）
+    Public Sub AppendIni(ByVal strText As String)
+        IO.File.AppendAllText(IniPath(), strText, Text.Encoding.GetEncoding("Shift-JIS"))
+    End Sub
+
     'テスト用の患者・入金データ（ptid 901～）を入れ直す
     Public Sub SeedDatabase()
         Dim strPort As String = If(Environment.GetEnvironmentVariable("ORCA_PGPORT"), "5432")
