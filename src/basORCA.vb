@@ -22,7 +22,7 @@ Module basORCA
     Public strORCANyukinName() As String = New String(0) {}
 
     'INI ファイルのパス（Get_Sys と同じ）
-    Private Function Get_IniPath() As String
+    Public Function Get_IniPath() As String
         Dim strPath As String = System.Windows.Forms.Application.StartupPath
         If strPath.EndsWith("\") = False Then strPath = strPath & "\"
         Return strPath & Get_AppExeName2() & ".ini"

@@ -6,15 +6,6 @@
 Public Class frmKaniPass
     Private Const strSection As String = "KaniPass"
 
-    ''' <summary>
-    ''' INIファイル名（Get_Sys と同じ exe 横のファイル）
-    ''' </summary>
-    Private Function Get_IniPath() As String
-        Dim strPath As String = System.Windows.Forms.Application.StartupPath
-        If strPath.EndsWith("\") = False Then strPath = strPath & "\"
-        Return strPath & Get_AppExeName2() & ".ini"
-    End Function
-
     Private Sub frmKaniPass_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim wc As System.Text.StringBuilder = New System.Text.StringBuilder
         Dim rc As Integer

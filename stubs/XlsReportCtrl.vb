@@ -138,6 +138,11 @@ Namespace Global.VBReport.XlsReportCtrl
                 Try
                     System.Diagnostics.Process.Start(objWInfo)
                 Catch ex As Exception
+                    'Mono（Linux）では文書を直接開けないため xdg-open に渡す
+                    Try
+                        System.Diagnostics.Process.Start("xdg-open", """" & objWInfo.FileName & """")
+                    Catch ex2 As Exception
+                    End Try
                 End Try
             End Sub
             '印刷の代わりに保存する
