@@ -617,7 +617,8 @@ Module basORCA_Madoguti_Syunyu
         Catch ex As Exception
 
             ' Any failure while opening, reading or splitting ends here. Fields assigned before
-            ' the failure keep their new values.
+            ' the failure keep their new values. A file left open is closed.
+            If Not sr Is Nothing Then sr.Close()
             MessageBox.Show("印字設定情報が取得できません。" + vbNewLine + ex.Message, "印字設定", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Get_Format_Data = -1
             Exit Function

@@ -220,6 +220,8 @@ Public Class frmMadoguti
         End If
 
         intWCount = 0
+        ' 前回の金種を残さない
+        ReDim intWPrintKinsyuData(10)
 
         ' A blank box adds nothing to the total. For example, 3 ten-thousand notes and 4 thousand
         ' notes give 34,000.
@@ -302,6 +304,10 @@ Public Class frmMadoguti
         ' Calc_Data zeroes all 40 slots, so the cash figures below have to be added after this
         ' call, not before.
         intRtn = Calc_Data()
+        If intRtn = -1 Then
+            MessageBox.Show("集計できないデータがあります。", "窓口収入", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
 
         ' The cash reconciliation runs only for the kind "現金". For any other kind, slots 21 and
         ' 23–30 keep the zeros written by Calc_Data.
@@ -1080,7 +1086,7 @@ Public Class frmMadoguti
             If intWWFlag = 1 Then   'プレビュー表示
                 .Out.PreView()
             Else
-                bolRtn = .Option.SetPrinter(False, "")
+                bolRtn = .Option.SetPrinter(False, cmbPrinter.Text)
                 .Out.DoPrint(strWPrintTable)
             End If
         End With

@@ -226,7 +226,7 @@ Public Class frmMain
         Catch ex As Exception
             ' A connection failure is recognised by its message text and sets NpgsqlConnOpen to
             ' False. Any other error shows its raw message.
-            If ex.Message.IndexOf("接続の確立に失敗") > 0 Then
+            If ex.Message.IndexOf("接続の確立に失敗") >= 0 Then
                 MessageBox.Show("ORCAに接続できません。", "ORCA接続エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 NpgsqlConnOpen = False
             Else
@@ -347,7 +347,7 @@ Public Class frmMain
                     .Visible = False
                     Do Until NpgsqlDataRdr.Read = False
                         If NpgsqlDataRdr.Item("joutaikbn").ToString.Trim = "8" AndAlso NpgsqlDataRdr.Item("skymoney").ToString.Trim = "0" Then GoTo zz
-                        If NpgsqlDataRdr.Item("joutaikbn").ToString.Trim = " " AndAlso NpgsqlDataRdr.Item("nyugaikbn").ToString = "1" Then GoTo zz
+                        If NpgsqlDataRdr.Item("joutaikbn").ToString.Trim = "" AndAlso NpgsqlDataRdr.Item("nyugaikbn").ToString = "1" Then GoTo zz
                         I = I + 1
                         .Rows.Add()
                         ' When strTokumeiMode is "0", the real number and names are shown. Any
@@ -579,7 +579,7 @@ Public Class frmMain
                             WWJihiTotal = WWJihiTotal + (WWTax1 + WWJihi1) * -1
                             'Ver 1.4---------------------
                             WWJihi1 = NpgsqlDataRdr.Item("jihi_tax")
-                            .Rows(I).Cells(26).Value = WWTax1 + (WWJihi1 * -1)
+                            .Rows(I).Cells(26).Value = (WWTax1 + WWJihi1) * -1
                         Else
                             .Rows(I).Cells(15).Value = 0
                             .Rows(I).Cells(16).Value = 0

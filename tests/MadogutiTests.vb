@@ -40,12 +40,8 @@ Public Class MadogutiTests
         Next
         fm.chkPreview.Checked = False
         fm.cmdPrint.PerformClick()
-        fm.Close()
 
-        Dim wb As NPOI.SS.UserModel.IWorkbook
-        Using fs As New IO.FileStream(strBook, IO.FileMode.Open, IO.FileAccess.Read)
-            wb = New NPOI.HSSF.UserModel.HSSFWorkbook(fs)
-        End Using
+        Dim wb As NPOI.SS.UserModel.IWorkbook = ReadBook()
         Assert.Equal(2, wb.NumberOfSheets)
         Dim sh = wb.GetSheetAt(0)
         Dim num = Function(a As String) sh.GetRow(New NPOI.SS.Util.CellReference(a).Row).GetCell(New NPOI.SS.Util.CellReference(a).Col).NumericCellValue
@@ -58,7 +54,20 @@ Public Class MadogutiTests
         Assert.Equal("入金一覧", lst.GetRow(0).GetCell(3).StringCellValue)
         Assert.Equal("両替", lst.GetRow(4).GetCell(3).StringCellValue)
         Assert.Equal(1000.0, lst.GetRow(5).GetCell(4).NumericCellValue)
+
+        '1万円を空にして印刷し直すと、金種の枚数も 0 になる
+        fm.txt10000.Text = ""
+        fm.cmdPrint.PerformClick()
+        fm.Close()
+        sh = ReadBook().GetSheetAt(0)
+        Assert.Equal({0.0, 3000}, {num("G6"), num("D34")})
     End Sub
+
+    Private Function ReadBook() As NPOI.SS.UserModel.IWorkbook
+        Using fs As New IO.FileStream(strBook, IO.FileMode.Open, IO.FileAccess.Read)
+            Return New NPOI.HSSF.UserModel.HSSFWorkbook(fs)
+        End Using
+    End Function
 
     <Fact>
     Public Sub Print_WrongCountOrNoKind_ShowsErrorAndBuildsNothing()
@@ -68,7 +77,11 @@ Public Class MadogutiTests
             fm.cmbSKubun1.Text = "01-現金"
             fm.txt10000.Text = "a"
             fm.cmdPrint.PerformClick()
-            Assert.Equal({"指定エラー:入金区分を指定して下さい。", "窓口現金:10,000円の指定が誤りです。"}, w.Messages)
+            '保険番号が空の行は集計できない
+            fm.txt10000.Text = ""
+            ORCA_Madoguti_Syunyu.My.MyProject.Forms.frmMain.dgvData.Rows(1).Cells(6).Value = ""
+            fm.cmdPrint.PerformClick()
+            Assert.Equal({"指定エラー:入金区分を指定して下さい。", "窓口現金:10,000円の指定が誤りです。", "窓口収入:集計できないデータがあります。"}, w.Messages)
         End Using
         fm.Close()
         Assert.False(IO.File.Exists(strBook))

@@ -46,17 +46,22 @@ Public Class MainTests
 
     <Fact>
     Public Sub Search_ComputesStatusAndAmounts()
+        '入院の状態区分が空白の明細（表示しない）と、室料差額のある入院の入金取消
+        SeedDatabase("INSERT INTO tbl_syumei (hospnum,ptid,nyugaikbn,denpnum,denpedanum,dailykey,nyukin_hoho,joutaikbn,skymoney,nyuhen_money) VALUES" & _
+                     " (1,903,'1',3,2,'" & TestDay & "0006001','01',' ',0,0),(1,903,'1',3,3,'" & TestDay & "0007001','01','6',0,20000);")
         Dim f = StartMain()
         Search(f)
+        Assert.Equal(4, f.dgvData.Rows.Count)
         '列: 8請求額 9状態 12入金額 13未収金 15自費1 16自費2 25室料差額 26消費税 27保険入金 28保険外入金
         Dim cols() As Integer = {8, 9, 12, 13, 15, 16, 25, 26, 27, 28}
         Dim rowText = Function(i As Integer) String.Join(",", cols.Select(Function(c) CStr(f.dgvData.Rows(i).Cells(c).Value)))
         Assert.Equal("20000,入金,20000,-20000,0,0,5500,500,14500,5500", rowText(0))
-        Assert.Equal("5000,請求入金,4000,1000,1100,0,0,100,2900,1100", rowText(1))
-        Assert.Equal("0,入金取消,3000,-3000,0,-500,0,0,3000,0", rowText(2))
-        Assert.Equal("02-振込", f.dgvData.Rows(2).Cells(11).Value)
+        Assert.Equal("0,入金取消,20000,0,0,0,-5500,-500,0,20000", rowText(1))
+        Assert.Equal("5000,請求入金,4000,1000,1100,0,0,100,2900,1100", rowText(2))
+        Assert.Equal("0,入金取消,3000,-3000,0,-500,0,0,3000,0", rowText(3))
+        Assert.Equal("02-振込", f.dgvData.Rows(3).Cells(11).Value)
         Assert.Equal("R02.02.01～R02.02.03", f.dgvData.Rows(0).Cells(14).Value)
-        Assert.Equal("女", f.dgvData.Rows(2).Cells(3).Value)
+        Assert.Equal("女", f.dgvData.Rows(3).Cells(3).Value)
     End Sub
 
     <Fact>

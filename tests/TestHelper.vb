@@ -26,8 +26,8 @@ Public Module TestHelper
         IO.File.AppendAllText(IniPath(), strText, Text.Encoding.GetEncoding("Shift-JIS"))
     End Sub
 
-    'テスト用の患者・入金データ（ptid 901～）を入れ直す
-    Public Sub SeedDatabase()
+    'テスト用の患者・入金データ（ptid 901～）を入れ直す。strExtra は続けて実行する SQL
+    Public Sub SeedDatabase(Optional ByVal strExtra As String = "")
         Dim strPort As String = If(Environment.GetEnvironmentVariable("ORCA_PGPORT"), "5432")
         Using cn As New Npgsql.NpgsqlConnection("Host=127.0.0.1;Port=" & strPort & ";Database=orca;Username=orca;Password=orca")
             cn.Open()
@@ -47,7 +47,7 @@ Public Module TestHelper
                 "INSERT INTO tbl_syumei (hospnum,ptid,nyugaikbn,denpnum,denpedanum,dailykey,nyukin_hoho,joutaikbn,skymoney,nyuhen_money) VALUES" & _
                 " (1,901,'2',1,1,'" & d & "0930001','01','1',5000,4000),(1,902,'2',2,1,'" & d & "1015001','02','6',3000,3000)," & _
                 " (1,903,'1',3,1,'" & d & "0005001','01','2',20000,20000),(1,904,'2',4,1,'202002040930001','01','1',1000,1000)," & _
-                " (1,905,'2',5,1,'" & d & "1100001','01','3',1000,1000);"
+                " (1,905,'2',5,1,'" & d & "1100001','01','3',1000,1000);" & strExtra
             Using cmd As New Npgsql.NpgsqlCommand(sql, cn)
                 cmd.ExecuteNonQuery()
             End Using
