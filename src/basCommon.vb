@@ -3,11 +3,6 @@
 ''' </summary>
 Module basCommon
 
-    'exe のあるフォルダ（末尾の区切りなし）
-    Public Function Get_AppPath() As String
-        Return Get_AppPath2()
-    End Function
-
     'exe のあるフォルダ（末尾の区切りなし）。呼出し側で "\ファイル名" を付ける
     Public Function Get_AppPath2() As String
         Return System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)

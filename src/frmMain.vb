@@ -199,7 +199,7 @@ Public Class frmMain
             '最新版をダウンロードされて方もあります。
             'ダウンロードの場合最新のマニュアルのみダウンロード可能
             'マニュアルが存在しない場合はバージョンアップのお知らせのみ
-            mnuHelpManual.Enabled = File.Exists(Get_AppPath() & "\manual.pdf")
+            mnuHelpManual.Enabled = File.Exists(Get_AppPath2() & "\manual.pdf")
 
             ' The default range runs from 00:00 today up to the current minute.
             txtSDay1.Value = Date.Today

@@ -50,7 +50,7 @@ Public Class KaniPassTests
 
     <Fact>
     Public Sub HelpManual_EnabledOnlyWithManualBesideExe()
-        Dim strPdf = Get_AppPath() & IO.Path.DirectorySeparatorChar & "manual.pdf"
+        Dim strPdf = Get_AppPath2() & IO.Path.DirectorySeparatorChar & "manual.pdf"
         Assert.False(StartMain().mnuHelpManual.Enabled)
         CloseMain()
         IO.File.WriteAllText(strPdf, "")
