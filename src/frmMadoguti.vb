@@ -388,31 +388,28 @@ Public Class frmMadoguti
         Dim intWCount As Integer = 0
         Dim intWRowMax As Integer
         Dim intWRowCount As Integer
-        Dim intWDataHTensu As Integer
-        Dim intWDataHCount As Integer
-        Dim intWDataDCount As Integer
+        Dim intWDataHokenNum As Integer
+        Dim intWDataNyukin As Integer
+        Dim intWDataMisyu As Integer
         Dim intWDataKeika As Integer
         Dim intWDataTKei As Integer
         Dim intWDKingaku As Integer
         Dim intWSonota As Integer
-        Dim intWSonotaNokori As Integer
+        Dim intRtn As Integer
         Dim intWSaKingaku As Integer
         Dim intWSeisen As Integer
         Dim intWRyouyouKingaku As Integer
         Dim intWWKingaku As Integer
         Dim intWFlag As Integer
         Dim intWPrintHokengai() As Integer
-        Dim strWDataGainyu As String
+        Dim strWDataJoutai As String
         Dim strWDataSKubun As String
-        Dim strWJyuyouName As String
+        Dim strWDataCode As String
         Dim strWDataHDay As String
         Dim strWDataNDay As String
         Dim strWDataNyuGai As String
         Dim strWDataHoken As String
-        Dim strWWDataHName As String
-        Dim strWDataHName As String
-
-        strWDataHName = ""
+        Dim strWDataName As String
 
         intWWKingaku = 0
 
@@ -547,7 +544,7 @@ Public Class frmMadoguti
                 intWRowMax = .Rows.Count
                 For intWRowCount = 0 To intWRowMax - 1
                     strWDataSKubun = CType(.Rows(intWRowCount).Cells(11).Value, String)
-                    strWDataGainyu = CType(.Rows(intWRowCount).Cells(9).Value, String)
+                    strWDataJoutai = CType(.Rows(intWRowCount).Cells(9).Value, String)
                     ' A row matches when the first two characters of column 11 equal those of the
                     ' selected entry. A null or one-character column 11, or a combo text shorter
                     ' than two characters, throws and ends the whole calculation with -1.
@@ -555,12 +552,12 @@ Public Class frmMadoguti
                        cmbSKubun1.Text.Substring(0, 2) = strWDataSKubun.Substring(0, 2) Then
                         ' Only these six kinds from column 9 are counted. Rows of any other kind
                         ' are skipped entirely.
-                        If strWDataGainyu = "請求入金" OrElse _
-                           strWDataGainyu = "入金" OrElse _
-                           strWDataGainyu = "入金取消" OrElse _
-                           strWDataGainyu = "請求取消" OrElse _
-                           strWDataGainyu = "返金" OrElse _
-                           strWDataGainyu = "診療訂正" Then
+                        If strWDataJoutai = "請求入金" OrElse _
+                           strWDataJoutai = "入金" OrElse _
+                           strWDataJoutai = "入金取消" OrElse _
+                           strWDataJoutai = "請求取消" OrElse _
+                           strWDataJoutai = "返金" OrElse _
+                           strWDataJoutai = "診療訂正" Then
                             intWFlag = 1
                         Else
                             intWFlag = 0
@@ -571,13 +568,13 @@ Public Class frmMadoguti
                     If intWFlag = 1 Then
                         'データを計算します
                         strWDataHoken = CType(.Rows(intWRowCount).Cells(6).Value, String)
-                        strWJyuyouName = CType(.Rows(intWRowCount).Cells(0).Value, String)
-                        strWWDataHName = CType(.Rows(intWRowCount).Cells(1).Value, String)
+                        strWDataCode = CType(.Rows(intWRowCount).Cells(0).Value, String)
+                        strWDataName = CType(.Rows(intWRowCount).Cells(1).Value, String)
                         strWDataHDay = CType(.Rows(intWRowCount).Cells(4).Value, String)
-                        intWDataHCount = CType(.Rows(intWRowCount).Cells(12).Value, Integer)
+                        intWDataNyukin = CType(.Rows(intWRowCount).Cells(12).Value, Integer)
                         strWDataNDay = CType(.Rows(intWRowCount).Cells(10).Value, String)
                         strWDataNyuGai = CType(.Rows(intWRowCount).Cells(5).Value, String)
-                        intWDataDCount = CType(.Rows(intWRowCount).Cells(13).Value, Integer)
+                        intWDataMisyu = CType(.Rows(intWRowCount).Cells(13).Value, Integer)
                         intWPrintHokengai(1) = CType(.Rows(intWRowCount).Cells(15).Value, Integer)
                         intWPrintHokengai(2) = CType(.Rows(intWRowCount).Cells(16).Value, Integer)
                         intWPrintHokengai(3) = CType(.Rows(intWRowCount).Cells(17).Value, Integer)
@@ -593,7 +590,7 @@ Public Class frmMadoguti
                                        intWPrintHokengai(6) + intWPrintHokengai(7) + intWPrintHokengai(8) + intWPrintHokengai(9) + intWPrintHokengai(10)
                         ' Column 6 must parse as an integer. It selects the category in the Select
                         ' Case further down.
-                        intWDataHTensu = Integer.Parse(strWDataHoken)
+                        intWDataHokenNum = Integer.Parse(strWDataHoken)
                         intWSaKingaku = CType(.Rows(intWRowCount).Cells(25).Value, Integer)
                         intWSonota = CType(.Rows(intWRowCount).Cells(26).Value, Integer)
                         intWRyouyouKingaku = CType(.Rows(intWRowCount).Cells(27).Value, Integer)
@@ -604,7 +601,7 @@ Public Class frmMadoguti
                         ' The local intWPrintHokengai is passed in here. The per-item blocks below
                         ' read intPrintHokengai instead, which is a different array from this
                         ' local one.
-                        intWSonotaNokori = Calc_Print_Hokengai(intWPrintHokengai, strWDataNyuGai, intWSaKingaku)
+                        intRtn = Calc_Print_Hokengai(intWPrintHokengai, strWDataNyuGai, intWSaKingaku)
 
                         ' Column 26 goes into slot 22 for every matching row, whatever its kind.
                         If intWSonota > 0 Then
@@ -612,54 +609,54 @@ Public Class frmMadoguti
                             intWPrintDataMadogutiKingaku(22) = intWPrintDataMadogutiKingaku(22) + intWSonota
                         End If
 
-                        If strWDataGainyu = "請求入金" OrElse _
-                           strWDataGainyu = "入金" OrElse _
-                           strWDataGainyu = "返金" Then
+                        If strWDataJoutai = "請求入金" OrElse _
+                           strWDataJoutai = "入金" OrElse _
+                           strWDataJoutai = "返金" Then
                             ' Splits the amount paid (column 12) between insured and non-insured.
                             ' Paying 5,000 against a non-insured total of 1,200 puts 3,800 into
                             ' intWDataKeika for the insured category and 1,200 into intWDataTKei.
-                            If intWDataHCount >= intWDKingaku Then
-                                intWDataKeika = intWDataHCount - intWDKingaku
+                            If intWDataNyukin >= intWDKingaku Then
+                                intWDataKeika = intWDataNyukin - intWDKingaku
                                 intWDataTKei = intWDKingaku
                                 intWFlag = 0
-                            ElseIf intWDataHCount < intWDKingaku AndAlso intWDKingaku > 0 Then
+                            ElseIf intWDataNyukin < intWDKingaku AndAlso intWDKingaku > 0 Then
                                 intWDataKeika = 0
-                                intWDataTKei = intWDataHCount
+                                intWDataTKei = intWDataNyukin
                                 intWFlag = 1
                                 intDataCount9 = intDataCount9 + 1
                                 strDataGainyu9(intDataCount9) = strWDataNyuGai
-                                strDataCode9(intDataCount9) = strWJyuyouName
-                                strDataName9(intDataCount9) = strWWDataHName
+                                strDataCode9(intDataCount9) = strWDataCode
+                                strDataName9(intDataCount9) = strWDataName
                                 strDataHDay9(intDataCount9) = strWDataHDay
                                 intDataKingaku9(intDataCount9) = intWDKingaku
                                 strDataNDay9(intDataCount9) = strWDataNDay
                                 strDataComment9(intDataCount9) = "保険外計=" & intWDKingaku.ToString
                             Else
-                                intWDataKeika = intWDataHCount
+                                intWDataKeika = intWDataNyukin
                                 intWDKingaku = 0
                                 intWFlag = 0
                             End If
                             ' For a refund, the column 13 amount is also carried into intWWKingaku
                             ' for the unpaid lists.
-                            If strWDataGainyu = "返金" Then
-                                intWWKingaku = intWDataDCount
+                            If strWDataJoutai = "返金" Then
+                                intWWKingaku = intWDataMisyu
                             End If
-                        ElseIf strWDataGainyu = "診療訂正" Then
+                        ElseIf strWDataJoutai = "診療訂正" Then
                             ' On a correction, a positive paid amount counts as insured income.
                             ' Otherwise the column 13 amount is carried forward instead.
-                            If intWDataHCount > 0 Then
-                                intWDataKeika = intWDataHCount
+                            If intWDataNyukin > 0 Then
+                                intWDataKeika = intWDataNyukin
                                 intWWKingaku = 0
                             Else
                                 intWDataKeika = 0
-                                intWWKingaku = intWDataDCount
+                                intWWKingaku = intWDataMisyu
                             End If
-                        ElseIf strWDataGainyu = "入金取消" Then
-                            intWDataKeika = intWDataHCount
-                            intWWKingaku = intWDataDCount
+                        ElseIf strWDataJoutai = "入金取消" Then
+                            intWDataKeika = intWDataNyukin
+                            intWWKingaku = intWDataMisyu
                         Else
                             intWDataKeika = 0
-                            intWWKingaku = intWDataDCount
+                            intWWKingaku = intWDataMisyu
                         End If
 
                         ' Non-insured item 1 adds to the total in slot 13, to its own slot 14 and
@@ -674,8 +671,8 @@ Public Class frmMadoguti
                             intWPrintDataMadogutiKingaku(14) = intWPrintDataMadogutiKingaku(14) + intPrintHokengai(1)
                             intDataCount6 = intDataCount6 + 1
                             strDataGainyu6(intDataCount6) = strWDataNyuGai
-                            strDataCode6(intDataCount6) = strWJyuyouName
-                            strDataName6(intDataCount6) = strWWDataHName
+                            strDataCode6(intDataCount6) = strWDataCode
+                            strDataName6(intDataCount6) = strWDataName
                             strDataHDay6(intDataCount6) = strWDataHDay
                             intDataKingaku6(intDataCount6) = intPrintHokengai(1)
                             strDataNDay6(intDataCount6) = strWDataNDay
@@ -688,8 +685,8 @@ Public Class frmMadoguti
                             intWPrintDataMadogutiKingaku(15) = intWPrintDataMadogutiKingaku(15) + intPrintHokengai(2)
                             intDataCount7 = intDataCount7 + 1
                             strDataGainyu7(intDataCount7) = strWDataNyuGai
-                            strDataCode7(intDataCount7) = strWJyuyouName
-                            strDataName7(intDataCount7) = strWWDataHName
+                            strDataCode7(intDataCount7) = strWDataCode
+                            strDataName7(intDataCount7) = strWDataName
                             strDataHDay7(intDataCount7) = strWDataHDay
                             intDataKingaku7(intDataCount7) = intPrintHokengai(2)
                             strDataNDay7(intDataCount7) = strWDataNDay
@@ -702,8 +699,8 @@ Public Class frmMadoguti
                             intWPrintDataMadogutiKingaku(16) = intWPrintDataMadogutiKingaku(16) + intPrintHokengai(3)
                             intDataCount8 = intDataCount8 + 1
                             strDataGainyu8(intDataCount8) = strWDataNyuGai
-                            strDataCode8(intDataCount8) = strWJyuyouName
-                            strDataName8(intDataCount8) = strWWDataHName
+                            strDataCode8(intDataCount8) = strWDataCode
+                            strDataName8(intDataCount8) = strWDataName
                             strDataHDay8(intDataCount8) = strWDataHDay
                             intDataKingaku8(intDataCount8) = intPrintHokengai(3)
                             strDataNDay8(intDataCount8) = strWDataNDay
@@ -716,8 +713,8 @@ Public Class frmMadoguti
                             intWPrintDataMadogutiKingaku(17) = intWPrintDataMadogutiKingaku(17) + intPrintHokengai(4)
                             intDataCount8 = intDataCount8 + 1
                             strDataGainyu8(intDataCount8) = strWDataNyuGai
-                            strDataCode8(intDataCount8) = strWJyuyouName
-                            strDataName8(intDataCount8) = strWWDataHName
+                            strDataCode8(intDataCount8) = strWDataCode
+                            strDataName8(intDataCount8) = strWDataName
                             strDataHDay8(intDataCount8) = strWDataHDay
                             intDataKingaku8(intDataCount8) = intPrintHokengai(4)
                             strDataNDay8(intDataCount8) = strWDataNDay
@@ -730,8 +727,8 @@ Public Class frmMadoguti
                             intWPrintDataMadogutiKingaku(18) = intWPrintDataMadogutiKingaku(18) + intPrintHokengai(5)
                             intDataCount8 = intDataCount8 + 1
                             strDataGainyu8(intDataCount8) = strWDataNyuGai
-                            strDataCode8(intDataCount8) = strWJyuyouName
-                            strDataName8(intDataCount8) = strWWDataHName
+                            strDataCode8(intDataCount8) = strWDataCode
+                            strDataName8(intDataCount8) = strWDataName
                             strDataHDay8(intDataCount8) = strWDataHDay
                             intDataKingaku8(intDataCount8) = intPrintHokengai(5)
                             strDataNDay8(intDataCount8) = strWDataNDay
@@ -744,8 +741,8 @@ Public Class frmMadoguti
                             intWPrintDataMadogutiKingaku(19) = intWPrintDataMadogutiKingaku(19) + intPrintHokengai(6)
                             intDataCount8 = intDataCount8 + 1
                             strDataGainyu8(intDataCount8) = strWDataNyuGai
-                            strDataCode8(intDataCount8) = strWJyuyouName
-                            strDataName8(intDataCount8) = strWWDataHName
+                            strDataCode8(intDataCount8) = strWDataCode
+                            strDataName8(intDataCount8) = strWDataName
                             strDataHDay8(intDataCount8) = strWDataHDay
                             intDataKingaku8(intDataCount8) = intPrintHokengai(6)
                             strDataNDay8(intDataCount8) = strWDataNDay
@@ -758,8 +755,8 @@ Public Class frmMadoguti
                             intWPrintDataMadogutiKingaku(20) = intWPrintDataMadogutiKingaku(20) + intPrintHokengai(7)
                             intDataCount8 = intDataCount8 + 1
                             strDataGainyu8(intDataCount8) = strWDataNyuGai
-                            strDataCode8(intDataCount8) = strWJyuyouName
-                            strDataName8(intDataCount8) = strWWDataHName
+                            strDataCode8(intDataCount8) = strWDataCode
+                            strDataName8(intDataCount8) = strWDataName
                             strDataHDay8(intDataCount8) = strWDataHDay
                             intDataKingaku8(intDataCount8) = intPrintHokengai(7)
                             strDataNDay8(intDataCount8) = strWDataNDay
@@ -775,12 +772,12 @@ Public Class frmMadoguti
                             If intWWKingaku <> 0 Then
                                 intDataCount10 = intDataCount10 + 1
                                 strDataGainyu10(intDataCount10) = strWDataNyuGai
-                                strDataCode10(intDataCount10) = strWJyuyouName
-                                strDataName10(intDataCount10) = strWWDataHName
+                                strDataCode10(intDataCount10) = strWDataCode
+                                strDataName10(intDataCount10) = strWDataName
                                 strDataHDay10(intDataCount10) = strWDataHDay
                                 intDataKingaku10(intDataCount10) = intWWKingaku
                                 strDataNDay10(intDataCount10) = strWDataNDay
-                                strDataComment10(intDataCount10) = strWDataGainyu
+                                strDataComment10(intDataCount10) = strWDataJoutai
                                 If strWDataNyuGai = "入院" Then
                                     intWPrintDataMadogutiCount(32) = intWPrintDataMadogutiCount(32) + 1
                                     intWPrintDataMadogutiKingaku(32) = intWPrintDataMadogutiKingaku(32) + intWWKingaku
@@ -793,12 +790,12 @@ Public Class frmMadoguti
                             If intWDataKeika + intWDataTKei > 0 Then
                                 intDataCount11 = intDataCount11 + 1
                                 strDataGainyu11(intDataCount11) = strWDataNyuGai
-                                strDataCode11(intDataCount11) = strWJyuyouName
-                                strDataName11(intDataCount11) = strWWDataHName
+                                strDataCode11(intDataCount11) = strWDataCode
+                                strDataName11(intDataCount11) = strWDataName
                                 strDataHDay11(intDataCount11) = strWDataHDay
                                 intDataKingaku11(intDataCount11) = intWDataKeika + intWDataTKei
                                 strDataNDay11(intDataCount11) = strWDataNDay
-                                strDataComment11(intDataCount11) = strWDataGainyu
+                                strDataComment11(intDataCount11) = strWDataJoutai
                                 If strWDataNyuGai = "入院" Then
                                     intWPrintDataMadogutiCount(31) = intWPrintDataMadogutiCount(31) + 1
                                     intWPrintDataMadogutiKingaku(31) = intWPrintDataMadogutiKingaku(31) + intWDataKeika + intWDataTKei
@@ -810,13 +807,13 @@ Public Class frmMadoguti
                         End If
 
                         ' A row with zero insured amount is listed in no category.
-                        If intWDataKeika <> 0 OrElse strWDataGainyu = "請求額0" Then
+                        If intWDataKeika <> 0 OrElse strWDataJoutai = "請求額0" Then
                             ' Column 6 maps to the first slot for 入院 and the second otherwise. Up
                             ' to 38 goes to slots 1/7 and list 1. 39–40 goes to slots 3/9 and list
                             ' 12. 41–99 goes to slots 2/8 and list 2. 971 and 975 go to slots 6/12
                             ' and list 5. 973 goes to slots 5/11 and list 4. 980 goes to slots
                             ' 4/10 and list 3. Any other code is left out of every insured total.
-                            Select Case intWDataHTensu
+                            Select Case intWDataHokenNum
                                 Case Is <= 38
                                     If strWDataNyuGai = "入院" Then
                                         intWPrintDataMadogutiCount(1) = intWPrintDataMadogutiCount(1) + 1
@@ -827,12 +824,12 @@ Public Class frmMadoguti
                                     End If
                                     intDataCount1 = intDataCount1 + 1
                                     strDataGainyu1(intDataCount1) = strWDataNyuGai
-                                    strDataCode1(intDataCount1) = strWJyuyouName
-                                    strDataName1(intDataCount1) = strWWDataHName
+                                    strDataCode1(intDataCount1) = strWDataCode
+                                    strDataName1(intDataCount1) = strWDataName
                                     strDataHDay1(intDataCount1) = strWDataHDay
                                     intDataKingaku1(intDataCount1) = intWDataKeika
                                     strDataNDay1(intDataCount1) = strWDataNDay
-                                    strDataComment1(intDataCount1) = strWDataGainyu
+                                    strDataComment1(intDataCount1) = strWDataJoutai
                                 Case 39, 40
                                     If strWDataNyuGai = "入院" Then
                                         intWPrintDataMadogutiCount(3) = intWPrintDataMadogutiCount(3) + 1
@@ -843,12 +840,12 @@ Public Class frmMadoguti
                                     End If
                                     intDataCount12 = intDataCount12 + 1
                                     strDataGainyu12(intDataCount12) = strWDataNyuGai
-                                    strDataCode12(intDataCount12) = strWJyuyouName
-                                    strDataName12(intDataCount12) = strWWDataHName
+                                    strDataCode12(intDataCount12) = strWDataCode
+                                    strDataName12(intDataCount12) = strWDataName
                                     strDataHDay12(intDataCount12) = strWDataHDay
                                     intDataKingaku12(intDataCount12) = intWDataKeika
                                     strDataNDay12(intDataCount12) = strWDataNDay
-                                    strDataComment12(intDataCount12) = strWDataGainyu
+                                    strDataComment12(intDataCount12) = strWDataJoutai
                                 Case 41 To 99
                                     If strWDataNyuGai = "入院" Then
                                         intWPrintDataMadogutiCount(2) = intWPrintDataMadogutiCount(2) + 1
@@ -859,12 +856,12 @@ Public Class frmMadoguti
                                     End If
                                     intDataCount2 = intDataCount2 + 1
                                     strDataGainyu2(intDataCount2) = strWDataNyuGai
-                                    strDataCode2(intDataCount2) = strWJyuyouName
-                                    strDataName2(intDataCount2) = strWWDataHName
+                                    strDataCode2(intDataCount2) = strWDataCode
+                                    strDataName2(intDataCount2) = strWDataName
                                     strDataHDay2(intDataCount2) = strWDataHDay
                                     intDataKingaku2(intDataCount2) = intWDataKeika
                                     strDataNDay2(intDataCount2) = strWDataNDay
-                                    strDataComment2(intDataCount2) = strWDataGainyu
+                                    strDataComment2(intDataCount2) = strWDataJoutai
                                 Case 971, 975
                                     If strWDataNyuGai = "入院" Then
                                         intWPrintDataMadogutiCount(6) = intWPrintDataMadogutiCount(6) + 1
@@ -875,12 +872,12 @@ Public Class frmMadoguti
                                     End If
                                     intDataCount5 = intDataCount5 + 1
                                     strDataGainyu5(intDataCount5) = strWDataNyuGai
-                                    strDataCode5(intDataCount5) = strWJyuyouName
-                                    strDataName5(intDataCount5) = strWWDataHName
+                                    strDataCode5(intDataCount5) = strWDataCode
+                                    strDataName5(intDataCount5) = strWDataName
                                     strDataHDay5(intDataCount5) = strWDataHDay
                                     intDataKingaku5(intDataCount5) = intWDataKeika
                                     strDataNDay5(intDataCount5) = strWDataNDay
-                                    strDataComment5(intDataCount5) = strWDataGainyu
+                                    strDataComment5(intDataCount5) = strWDataJoutai
                                 Case 973
                                     If strWDataNyuGai = "入院" Then
                                         intWPrintDataMadogutiCount(5) = intWPrintDataMadogutiCount(5) + 1
@@ -891,12 +888,12 @@ Public Class frmMadoguti
                                     End If
                                     intDataCount4 = intDataCount4 + 1
                                     strDataGainyu4(intDataCount4) = strWDataNyuGai
-                                    strDataCode4(intDataCount4) = strWJyuyouName
-                                    strDataName4(intDataCount4) = strWWDataHName
+                                    strDataCode4(intDataCount4) = strWDataCode
+                                    strDataName4(intDataCount4) = strWDataName
                                     strDataHDay4(intDataCount4) = strWDataHDay
                                     intDataKingaku4(intDataCount4) = intWDataKeika
                                     strDataNDay4(intDataCount4) = strWDataNDay
-                                    strDataComment4(intDataCount4) = strWDataGainyu
+                                    strDataComment4(intDataCount4) = strWDataJoutai
                                 Case 980
                                     If strWDataNyuGai = "入院" Then
                                         intWPrintDataMadogutiCount(4) = intWPrintDataMadogutiCount(4) + 1
@@ -907,12 +904,12 @@ Public Class frmMadoguti
                                     End If
                                     intDataCount3 = intDataCount3 + 1
                                     strDataGainyu3(intDataCount3) = strWDataNyuGai
-                                    strDataCode3(intDataCount3) = strWJyuyouName
-                                    strDataName3(intDataCount3) = strWWDataHName
+                                    strDataCode3(intDataCount3) = strWDataCode
+                                    strDataName3(intDataCount3) = strWDataName
                                     strDataHDay3(intDataCount3) = strWDataHDay
                                     intDataKingaku3(intDataCount3) = intWDataKeika
                                     strDataNDay3(intDataCount3) = strWDataNDay
-                                    strDataComment3(intDataCount3) = strWDataGainyu
+                                    strDataComment3(intDataCount3) = strWDataJoutai
                             End Select
                         End If
                     End If
@@ -1077,7 +1074,7 @@ Public Class frmMadoguti
                 intRtn = Print_Sub_ichiran(XlsReportCtrl1, "出金一覧", intDataCount14, strDataGainyu14, strDataCode14, strDataName14, strDataHDay14, intDataKingaku14, strDataNDay14, strDataComment14, strPrintMadogutiMidashi)
             End If
 
-            .Page.Attr.Center = CType(1, VBReport.XlsReportCtrl.xlPageCenter)
+            .Page.Attr.Center = VBReport.XlsReportCtrl.xlPageCenter.xlCenterHorizontal
             .Option.ViewCaption = strWPrintTable
             .Option.ViewWindowState = FormWindowState.Maximized
             .Option.SaveName = strWPrintTable & "控え.xls"
