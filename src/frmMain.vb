@@ -28,7 +28,7 @@ Public Class frmMain
     Private Sub cmdOut_Click(sender As System.Object, e As System.EventArgs) Handles cmdOut.Click
         Dim r As Integer
         Dim CSVファイル名 As String
-        Dim I, J As Integer
+        Dim I As Integer
         Dim s As String
 
         s = "CSVファイル(*.csv)|*.csv|すべてのファイル(*.*)|*.*"
@@ -312,7 +312,7 @@ Public Class frmMain
         Dim WWTax1 As Integer                   '税１
         Dim J As Integer
         Dim WWSex As String
-        Dim WWKey As String
+        Dim WWNyukinHoho As String
         Dim WWHokenIn, WWHokenOutIn, WWJihiTotal As Integer
 
         Dim I As Integer = 0
@@ -322,7 +322,6 @@ Public Class frmMain
         WWMisyuuGaku = 0
         WWJihi1 = 0
         WWTax1 = 0
-        WWKey = ""
         WWHokenIn = 0
         WWHokenOutIn = 0
         WWJihiTotal = 0
@@ -409,12 +408,12 @@ Public Class frmMain
                         .Rows(I).Cells(10).Value = Convert_ORCADate_Wareki2(NpgsqlDataRdr.Item("dailykey").ToString.Substring(0, 8)) & " " & _
                                                    NpgsqlDataRdr.Item("dailykey").ToString.Substring(8, 2) & ":" & _
                                                    NpgsqlDataRdr.Item("dailykey").ToString.Substring(10, 2)
-                        ' WWSex now holds the payment method code. Code "00" shows a blank cell.
-                        WWSex = NpgsqlDataRdr.Item("nyukin_hoho").ToString.Trim
-                        If WWSex = "00" Then
+                        ' Payment method code "00" shows a blank cell.
+                        WWNyukinHoho = NpgsqlDataRdr.Item("nyukin_hoho").ToString.Trim
+                        If WWNyukinHoho = "00" Then
                             .Rows(I).Cells(11).Value = ""
                         Else
-                            .Rows(I).Cells(11).Value = WWSex & "-" & ORCA_Set_NyukinHoho(WWSex)
+                            .Rows(I).Cells(11).Value = WWNyukinHoho & "-" & ORCA_Set_NyukinHoho(WWNyukinHoho)
                         End If
                         WWNyuukinGaku = NpgsqlDataRdr.Item("nyuhen_money")
                         .Rows(I).Cells(12).Value = WWNyuukinGaku
