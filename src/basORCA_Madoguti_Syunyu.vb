@@ -559,15 +559,15 @@ Module basORCA_Madoguti_Syunyu
     Public Function Get_Format_Data() As Integer
 
         Dim index As Integer
-        Dim strWOption() As String                          'items接続文字列分割用
-        Dim intWFile As Integer
+        Dim strWOption() As String                          '行のカンマ分割用
+        Dim intWLine As Integer
         ' Holds indexes 0 to 100, so at most 100 lines can be read. A 101st line raises
         ' IndexOutOfRangeException, which the Catch below turns into the error message and -1.
         ' Captions already copied into the module fields by then are unaffected, because the
         ' copying happens only after the whole file is read.
         Dim strWImage() As String = New String(100) {}      'ファイル         99/11/3
 
-        intWFile = 0
+        intWLine = 0
         Dim sr As System.IO.StreamReader
         Dim s As String
         Try
@@ -577,8 +577,8 @@ Module basORCA_Madoguti_Syunyu
                 ' Only the second comma-separated field of each line is kept. A line with no comma
                 ' has no index 1, and reading it fails into the Catch.
                 strWOption = s.Split(",")
-                intWFile = intWFile + 1
-                strWImage(intWFile) = strWOption(1)
+                intWLine = intWLine + 1
+                strWImage(intWLine) = strWOption(1)
                 s = sr.ReadLine
             Loop
             sr.Close()
@@ -647,7 +647,7 @@ Module basORCA_Madoguti_Syunyu
         If strPath.EndsWith("\") = False Then strPath = strPath & "\"
         strPath = strPath & Get_AppExeName2() & ".ini"
 
-        '枠線選択
+        'つり銭
         rc = GetPrivateProfileString("Option", "Turisen", "0", wc, wc.Capacity, strPath)
         strTuri = wc.ToString()
 
@@ -758,7 +758,7 @@ Module basORCA_Madoguti_Syunyu
         If strPath.EndsWith("\") = False Then strPath = strPath & "\"
         strPath = strPath & Get_AppExeName2() & ".ini"
 
-        '枠線選択
+        'つり銭
         rc = WritePrivateProfileString("Option", "Turisen", strTuri, strPath)
 
         '匿名表示設定

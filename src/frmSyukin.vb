@@ -13,7 +13,7 @@ Public Class frmSyukin
     End Sub
 
     ''' <summary>
-    ''' Blanks the controls only. The shared arrays and the database stay unchanged until Save is
+    ''' Blanks the controls only. The shared arrays and the INI file stay unchanged until Save is
     ''' pressed, so Clear followed by Cancel leaves the stored rows as they were.
     ''' </summary>
     Private Sub cmdClear_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdClear.Click
@@ -72,7 +72,7 @@ Public Class frmSyukin
     ''' closes whatever value the call returns.
     ''' </summary>
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
-        Dim intDbCheck As Integer
+        Dim intPutCheck As Integer
 
         ' All fifteen rows are copied, blank ones included, so a cleared row overwrites its old
         ' value with an empty string instead of keeping it.
@@ -130,7 +130,7 @@ Public Class frmSyukin
 
         ' This call must come after all three arrays are filled. If it ran earlier, the arrays
         ' would still hold the values from before this edit.
-        intDbCheck = basORCA_Madoguti_Syunyu.Put_Sys_Syukin()
+        intPutCheck = basORCA_Madoguti_Syunyu.Put_Sys_Syukin()
 
         Me.Close()
     End Sub
